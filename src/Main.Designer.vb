@@ -32,4 +32,758 @@ Partial Class Main
     Friend WithEvents tbMasterDatabaseUser As System.Windows.Forms.TextBox
     Friend WithEvents tbMasterDatabasePassword As System.Windows.Forms.TextBox
     Friend WithEvents Label33 As System.Windows.Forms.Label
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Creates the wizard's controls and places them on its pages.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Timer1 = New Timer(Me.components)
+        Me.TabControl1 = New TabControl()
+        Me.Panel1 = New Panel()
+        Me.Panel2 = New Panel()
+        Me.Panel3 = New Panel()
+        Me.Panel5 = New Panel()
+        Me.bBack = New Button()
+        Me.bNext = New Button()
+        Me.bCancel = New Button()
+        Me.TabPage1 = New TabPage()
+        Me.TableLayoutPanel1 = New TableLayoutPanel()
+        Me.Label1 = New Label()
+        Me.Label2 = New Label()
+        Me.CLOUD_PROVIDER = New ComboBox()
+        Me.textCLOUD_BUCKET = New Label()
+        Me.CLOUD_BUCKET = New TextBox()
+        Me.TabPage2 = New TabPage()
+        Me.TableLayoutPanel10 = New TableLayoutPanel()
+        Me.Label68 = New Label()
+        Me.Label67 = New Label()
+        Me.Label66 = New Label()
+        Me.Label65 = New Label()
+        Me.Label64 = New Label()
+        Me.Label63 = New Label()
+        Me.Label62 = New Label()
+        Me.Label61 = New Label()
+        Me.Label60 = New Label()
+        Me.Label59 = New Label()
+        Me.Label55 = New Label()
+        Me.Label54 = New Label()
+        Me.Label53 = New Label()
+        Me.Label52 = New Label()
+        Me.Label51 = New Label()
+        Me.Label50 = New Label()
+        Me.Label49 = New Label()
+        Me.Label39 = New Label()
+        Me.Label3 = New Label()
+        Me.TabPage3 = New TabPage()
+        Me.TableLayoutPanel3 = New TableLayoutPanel()
+        Me.Label4 = New Label()
+        Me.CLOUD_AMAZON_S3_ID = New TextBox()
+        Me.CLOUD_AMAZON_S3_KEY = New TextBox()
+        Me.Label87 = New Label()
+        Me.CLOUD_AMAZON_S3_REGION = New ComboBox()
+        Me.CLOUD_AMAZON_S3_ENDPOINT = New ComboBox()
+        Me.CLOUD_AMAZON_S3_REDUCED = New CheckBox()
+        Me.TabPage4 = New TabPage()
+        Me.TableLayoutPanel4 = New TableLayoutPanel()
+        Me.Label8 = New Label()
+        Me.CLOUD_RACKSPACE_USERNAME = New TextBox()
+        Me.CLOUD_RACKSPACE_API_KEY = New TextBox()
+        Me.TabPage5 = New TabPage()
+        Me.TableLayoutPanel5 = New TableLayoutPanel()
+        Me.Label10 = New Label()
+        Me.CLOUD_EMC_ATMOS_FULL_TOKEN_ID = New TextBox()
+        Me.CLOUD_EMC_ATMOS_SHARED_SECRET = New TextBox()
+        Me.Label95 = New Label()
+        Me.CLOUD_EMC_ATMOS_ENDPOINT = New ComboBox()
+        Me.CLOUD_EMC_ATMOS_PORT = New ComboBox()
+        Me.TabPage6 = New TabPage()
+        Me.TableLayoutPanel6 = New TableLayoutPanel()
+        Me.Label11 = New Label()
+        Me.CLOUD_NIRVANIX_APP_NAME = New TextBox()
+        Me.Label13 = New Label()
+        Me.CLOUD_NIRVANIX_APP_KEY = New TextBox()
+        Me.Label14 = New Label()
+        Me.CLOUD_NIRVANIX_USERNAME = New TextBox()
+        Me.CLOUD_NIRVANIX_PASSWORD = New TextBox()
+        Me.TabPage7 = New TabPage()
+        Me.TableLayoutPanel7 = New TableLayoutPanel()
+        Me.Label16 = New Label()
+        Me.CLOUD_MICROSOFT_AZURE_ACCOUNT = New TextBox()
+        Me.CLOUD_MICROSOFT_AZURE_ACCESS_KEY = New TextBox()
+        Me.TabPage8 = New TabPage()
+        Me.Label17 = New Label()
+        Me.TextBox1 = New TextBox()
+        Me.Label18 = New Label()
+        Me.Label19 = New Label()
+        Me.TabPage9 = New TabPage()
+        Me.TextBox2 = New TextBox()
+        Me.Label20 = New Label()
+        Me.TextBox3 = New TextBox()
+        Me.TabPage10 = New TabPage()
+        Me.TextBox4 = New TextBox()
+        Me.TextBox5 = New TextBox()
+        Me.Label23 = New Label()
+        Me.Label24 = New Label()
+        Me.TextBox6 = New TextBox()
+        Me.TabPage11 = New TabPage()
+        Me.Label25 = New Label()
+        Me.TextBox7 = New TextBox()
+        Me.TextBox8 = New TextBox()
+        Me.Label26 = New Label()
+        Me.Label27 = New Label()
+        Me.TextBox9 = New TextBox()
+        Me.TabPage12 = New TabPage()
+        Me.TextBox10 = New TextBox()
+        Me.Label28 = New Label()
+        Me.Label29 = New Label()
+        Me.TextBox11 = New TextBox()
+        Me.TextBox12 = New TextBox()
+        Me.Label30 = New Label()
+        Me.Label31 = New Label()
+        Me.TextBox13 = New TextBox()
+        Me.TabPage13 = New TabPage()
+        Me.Label32 = New Label()
+        Me.TextBox14 = New TextBox()
+        Me.TabPage14 = New TabPage()
+        Me.TabPage15 = New TabPage()
+        Me.TableLayoutPanel2 = New TableLayoutPanel()
+        Me.Label48 = New Label()
+        Me.TextBox15 = New TextBox()
+        Me.TextBox16 = New TextBox()
+        Me.TabPage16 = New TabPage()
+        Me.TableLayoutPanel8 = New TableLayoutPanel()
+        Me.Label47 = New Label()
+        Me.OPTIMISE = New ComboBox()
+        Me.LATENCY = New ComboBox()
+        Me.Label34 = New Label()
+        Me.DOWNLOAD = New Label()
+        Me.Label35 = New Label()
+        Me.UPLOAD = New Label()
+        Me.CONNECTIVITY = New Label()
+        Me.Label15 = New Label()
+        Me.STORAGE_IMAGE = New ComboBox()
+        Me.bTest = New Button()
+        Me.TEST_SIZE = New ComboBox()
+        Me.bRecalculate = New Button()
+        Me.ProgressBar = New ProgressBar()
+        Me.ProgressText = New Label()
+        Me.TabPage17 = New TabPage()
+        Me.TableLayoutPanel9 = New TableLayoutPanel()
+        Me.Label37 = New Label()
+        Me.TextBox17 = New TextBox()
+        Me.Label38 = New Label()
+        Me.TextBox18 = New TextBox()
+        Me.Label74 = New Label()
+        Me.TextBox19 = New TextBox()
+        Me.TextBox20 = New TextBox()
+        Me.TabPage18 = New TabPage()
+        Me.TabPage19 = New TabPage()
+        Me.TableLayoutPanel11 = New TableLayoutPanel()
+        Me.Label72 = New Label()
+        Me.CLOUD_PROXY = New TextBox()
+        Me.Label70 = New Label()
+        Me.CLOUD_PROXY_USERNAME = New TextBox()
+        Me.Label75 = New Label()
+        Me.CLOUD_PROXY_PASSWORD = New TextBox()
+        Me.Label69 = New Label()
+        Me.CLOUD_PROXY_DOMAIN = New TextBox()
+        Me.TabPage20 = New TabPage()
+        Me.TableLayoutPanel12 = New TableLayoutPanel()
+        Me.Label76 = New Label()
+        Me.CLOUD_WINDOWS_SHARE = New TextBox()
+        Me.TabPage21 = New TabPage()
+        Me.TableLayoutPanel13 = New TableLayoutPanel()
+        Me.Label80 = New Label()
+        Me.CLOUD_WEBDAV_URL = New TextBox()
+        Me.Label79 = New Label()
+        Me.CLOUD_WEBDAV_USERNAME = New TextBox()
+        Me.Label78 = New Label()
+        Me.CLOUD_WEBDAV_PASSWORD = New TextBox()
+        Me.Label77 = New Label()
+        Me.CLOUD_WEBDAV_DOMAIN = New TextBox()
+        Me.TabPage22 = New TabPage()
+        Me.TableLayoutPanel14 = New TableLayoutPanel()
+        Me.Label81 = New Label()
+        Me.CLOUD_FTP_URL = New TextBox()
+        Me.Label84 = New Label()
+        Me.CLOUD_FTP_USERNAME = New TextBox()
+        Me.CLOUD_FTP_PASSWORD = New TextBox()
+        Me.CLOUD_FTP_PASSIVE = New CheckBox()
+        Me.TabPage23 = New TabPage()
+        Me.TableLayoutPanel15 = New TableLayoutPanel()
+        Me.Label88 = New Label()
+        Me.CLOUD_CLOUDDRIVE_USERNAME = New TextBox()
+        Me.Label86 = New Label()
+        Me.CLOUD_CLOUDDRIVE_PASSWORD = New TextBox()
+        Me.TabPage24 = New TabPage()
+        Me.TableLayoutPanel16 = New TableLayoutPanel()
+        Me.Label36 = New Label()
+        Me.STORAGE_PROVIDER = New ComboBox()
+        Me.STORAGE_CLUSTER_SIZE = New ComboBox()
+        Me.Label82 = New Label()
+        Me.STORAGE_ENCRYPTION = New TextBox()
+        Me.STORAGE_COMPRESSION = New CheckBox()
+        Me.Upload0 = New CheckBox()
+        Me.Upload1 = New CheckBox()
+        Me.Upload2 = New CheckBox()
+        Me.Upload3 = New CheckBox()
+        Me.Upload4 = New CheckBox()
+        Me.Upload5 = New CheckBox()
+        Me.Upload6 = New CheckBox()
+        Me.Upload7 = New CheckBox()
+        Me.Upload8 = New CheckBox()
+        Me.Upload9 = New CheckBox()
+        Me.Upload10 = New CheckBox()
+        Me.Upload11 = New CheckBox()
+        Me.Upload12 = New CheckBox()
+        Me.Upload13 = New CheckBox()
+        Me.Upload14 = New CheckBox()
+        Me.Upload15 = New CheckBox()
+        Me.Upload16 = New CheckBox()
+        Me.Upload17 = New CheckBox()
+        Me.Upload18 = New CheckBox()
+        Me.Upload19 = New CheckBox()
+        Me.Upload20 = New CheckBox()
+        Me.Upload21 = New CheckBox()
+        Me.Upload22 = New CheckBox()
+        Me.Upload23 = New CheckBox()
+        Me.TabPage25 = New TabPage()
+        Me.TableLayoutPanel17 = New TableLayoutPanel()
+        Me.Label85 = New Label()
+        Me.STORAGE_FILESYSTEM_INCLUDE = New TextBox()
+        Me.Label89 = New Label()
+        Me.STORAGE_FILESYSTEM_EXCLUDE = New TextBox()
+        Me.TabPage26 = New TabPage()
+        Me.TableLayoutPanel18 = New TableLayoutPanel()
+        Me.Label90 = New Label()
+        Me.STORAGE_DATABASE_TYPE = New ComboBox()
+        Me.STORAGE_DATABASE_SERVER = New TextBox()
+        Me.Label94 = New Label()
+        Me.STORAGE_DATABASE_NAME = New TextBox()
+        Me.Label93 = New Label()
+        Me.STORAGE_DATABASE_USERNAME = New TextBox()
+        Me.STORAGE_DATABASE_PASSWORD = New TextBox()
+        Me.SuspendLayout()
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Dock = DockStyle.Fill
+        Me.TabControl1.TabPages.AddRange(New TabPage() {Me.TabPage1, Me.TabPage2, Me.TabPage3, Me.TabPage4, Me.TabPage5, Me.TabPage6, Me.TabPage7, Me.TabPage8, Me.TabPage9, Me.TabPage10, Me.TabPage11, Me.TabPage12, Me.TabPage13, Me.TabPage14, Me.TabPage15, Me.TabPage16, Me.TabPage17, Me.TabPage18, Me.TabPage19, Me.TabPage20, Me.TabPage21, Me.TabPage22, Me.TabPage23, Me.TabPage24, Me.TabPage25, Me.TabPage26})
+        '
+        'Panel1: the button bar under TabControl1, one Panel per button
+        '
+        Me.Panel1.Dock = DockStyle.Bottom
+        Me.Panel1.Height = 40
+        Me.Panel1.Padding = New Padding(6)
+        Me.Panel1.Controls.AddRange(New Control() {Me.Panel2, Me.Panel3, Me.Panel5})
+        Me.Panel2.Dock = DockStyle.Right
+        Me.Panel2.Width = 86
+        Me.Panel2.Padding = New Padding(6, 0, 0, 0)
+        Me.Panel2.Controls.Add(Me.bBack)
+        Me.Panel3.Dock = DockStyle.Right
+        Me.Panel3.Width = 86
+        Me.Panel3.Padding = New Padding(6, 0, 0, 0)
+        Me.Panel3.Controls.Add(Me.bNext)
+        Me.Panel5.Dock = DockStyle.Right
+        Me.Panel5.Width = 86
+        Me.Panel5.Padding = New Padding(6, 0, 0, 0)
+        Me.Panel5.Controls.Add(Me.bCancel)
+        Me.bBack.Dock = DockStyle.Fill
+        Me.bBack.Text = "< Back"
+        Me.bNext.Dock = DockStyle.Fill
+        Me.bNext.Text = "Next >"
+        Me.bCancel.Dock = DockStyle.Fill
+        Me.bCancel.Text = "Cancel"
+        '
+        'TabPage1
+        '
+        Me.TabPage1.Text = "Provider"
+        Me.TabPage1.Controls.Add(Me.TableLayoutPanel1)
+        Me.TableLayoutPanel1.ColumnCount = 2
+        Me.TableLayoutPanel1.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel1.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.Dock = DockStyle.Fill
+        Me.TableLayoutPanel1.Controls.AddRange(New Control() {Me.Label1, Me.Label2, Me.CLOUD_PROVIDER, Me.textCLOUD_BUCKET, Me.CLOUD_BUCKET})
+        Me.TableLayoutPanel1.SetColumnSpan(Me.Label1, 2)
+        Me.Label1.AutoSize = True
+        Me.Label1.Text = "Choose the cloud provider"
+        Me.Label2.AutoSize = True
+        Me.Label2.Text = "Provider"
+        Me.CLOUD_PROVIDER.Dock = DockStyle.Fill
+        Me.textCLOUD_BUCKET.AutoSize = True
+        Me.textCLOUD_BUCKET.Text = "Bucket"
+        Me.CLOUD_BUCKET.Dock = DockStyle.Fill
+        '
+        'TabPage2
+        '
+        Me.TabPage2.Text = "TabPage2"
+        Me.TabPage2.Controls.Add(Me.TableLayoutPanel10)
+        Me.TableLayoutPanel10.ColumnCount = 2
+        Me.TableLayoutPanel10.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel10.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel10.Dock = DockStyle.Fill
+        Me.TableLayoutPanel10.AutoScroll = True
+        Me.TableLayoutPanel10.Controls.AddRange(New Control() {Me.Label68, Me.Label67, Me.Label66, Me.Label65, Me.Label64, Me.Label63, Me.Label62, Me.Label61, Me.Label60, Me.Label59, Me.Label55, Me.Label54, Me.Label53, Me.Label52, Me.Label51, Me.Label50, Me.Label49, Me.Label39, Me.Label3})
+        Me.Label68.Text = "Label68"
+        Me.Label67.Text = "Label67"
+        Me.Label66.Text = "Label66"
+        Me.Label65.Text = "Label65"
+        Me.Label64.Text = "Label64"
+        Me.Label63.Text = "Label63"
+        Me.Label62.Text = "Label62"
+        Me.Label61.Text = "Label61"
+        Me.Label60.Text = "Label60"
+        Me.Label59.Text = "Label59"
+        Me.Label55.Text = "Label55"
+        Me.Label54.Text = "Label54"
+        Me.Label53.Text = "Label53"
+        Me.Label52.Text = "Label52"
+        Me.Label51.Text = "Label51"
+        Me.Label50.Text = "Label50"
+        Me.Label49.Text = "Label49"
+        Me.Label39.Text = "Label39"
+        Me.Label3.Text = "Label3"
+        '
+        'TabPage3
+        '
+        Me.TabPage3.Text = "Amazon S3"
+        Me.TabPage3.Controls.Add(Me.TableLayoutPanel3)
+        Me.TableLayoutPanel3.ColumnCount = 2
+        Me.TableLayoutPanel3.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel3.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel3.Dock = DockStyle.Fill
+        Me.TableLayoutPanel3.Controls.AddRange(New Control() {Me.Label4, Me.CLOUD_AMAZON_S3_ID, Me.CLOUD_AMAZON_S3_KEY, Me.Label87, Me.CLOUD_AMAZON_S3_REGION, Me.CLOUD_AMAZON_S3_ENDPOINT, Me.CLOUD_AMAZON_S3_REDUCED})
+        Me.TableLayoutPanel3.SetRowSpan(Me.Label4, 2)
+        Me.Label4.AutoSize = True
+        Me.Label4.Text = "Access key ID and secret key"
+        Me.CLOUD_AMAZON_S3_ID.Dock = DockStyle.Fill
+        Me.CLOUD_AMAZON_S3_KEY.Dock = DockStyle.Fill
+        Me.TableLayoutPanel3.SetRowSpan(Me.Label87, 2)
+        Me.Label87.AutoSize = True
+        Me.Label87.Text = "Region"
+        Me.CLOUD_AMAZON_S3_REGION.Dock = DockStyle.Fill
+        Me.CLOUD_AMAZON_S3_ENDPOINT.Dock = DockStyle.Fill
+        Me.TableLayoutPanel3.SetColumnSpan(Me.CLOUD_AMAZON_S3_REDUCED, 2)
+        Me.CLOUD_AMAZON_S3_REDUCED.AutoSize = True
+        Me.CLOUD_AMAZON_S3_REDUCED.Text = "Reduced redundancy"
+        '
+        'TabPage4
+        '
+        Me.TabPage4.Text = "Rackspace"
+        Me.TabPage4.Controls.Add(Me.TableLayoutPanel4)
+        Me.TableLayoutPanel4.ColumnCount = 2
+        Me.TableLayoutPanel4.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel4.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel4.Dock = DockStyle.Fill
+        Me.TableLayoutPanel4.Controls.AddRange(New Control() {Me.Label8, Me.CLOUD_RACKSPACE_USERNAME, Me.CLOUD_RACKSPACE_API_KEY})
+        Me.TableLayoutPanel4.SetRowSpan(Me.Label8, 2)
+        Me.Label8.AutoSize = True
+        Me.Label8.Text = "Username and API key"
+        Me.CLOUD_RACKSPACE_USERNAME.Dock = DockStyle.Fill
+        Me.CLOUD_RACKSPACE_API_KEY.Dock = DockStyle.Fill
+        '
+        'TabPage5
+        '
+        Me.TabPage5.Text = "EMC Atmos"
+        Me.TabPage5.Controls.Add(Me.TableLayoutPanel5)
+        Me.TableLayoutPanel5.ColumnCount = 2
+        Me.TableLayoutPanel5.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel5.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel5.Dock = DockStyle.Fill
+        Me.TableLayoutPanel5.Controls.AddRange(New Control() {Me.Label10, Me.CLOUD_EMC_ATMOS_FULL_TOKEN_ID, Me.CLOUD_EMC_ATMOS_SHARED_SECRET, Me.Label95, Me.CLOUD_EMC_ATMOS_ENDPOINT, Me.CLOUD_EMC_ATMOS_PORT})
+        Me.TableLayoutPanel5.SetRowSpan(Me.Label10, 2)
+        Me.Label10.AutoSize = True
+        Me.Label10.Text = "Full token ID and shared secret"
+        Me.CLOUD_EMC_ATMOS_FULL_TOKEN_ID.Dock = DockStyle.Fill
+        Me.CLOUD_EMC_ATMOS_SHARED_SECRET.Dock = DockStyle.Fill
+        Me.TableLayoutPanel5.SetRowSpan(Me.Label95, 2)
+        Me.Label95.AutoSize = True
+        Me.Label95.Text = "Endpoint and port"
+        Me.CLOUD_EMC_ATMOS_ENDPOINT.Dock = DockStyle.Fill
+        Me.CLOUD_EMC_ATMOS_PORT.Dock = DockStyle.Fill
+        '
+        'TabPage6
+        '
+        Me.TabPage6.Text = "Nirvanix"
+        Me.TabPage6.Controls.Add(Me.TableLayoutPanel6)
+        Me.TableLayoutPanel6.ColumnCount = 2
+        Me.TableLayoutPanel6.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel6.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel6.Dock = DockStyle.Fill
+        Me.TableLayoutPanel6.Controls.AddRange(New Control() {Me.Label11, Me.CLOUD_NIRVANIX_APP_NAME, Me.Label13, Me.CLOUD_NIRVANIX_APP_KEY, Me.Label14, Me.CLOUD_NIRVANIX_USERNAME, Me.CLOUD_NIRVANIX_PASSWORD})
+        Me.Label11.AutoSize = True
+        Me.Label11.Text = "Application name"
+        Me.CLOUD_NIRVANIX_APP_NAME.Dock = DockStyle.Fill
+        Me.Label13.AutoSize = True
+        Me.Label13.Text = "Application key"
+        Me.CLOUD_NIRVANIX_APP_KEY.Dock = DockStyle.Fill
+        Me.TableLayoutPanel6.SetRowSpan(Me.Label14, 2)
+        Me.Label14.AutoSize = True
+        Me.Label14.Text = "Username and password"
+        Me.CLOUD_NIRVANIX_USERNAME.Dock = DockStyle.Fill
+        Me.CLOUD_NIRVANIX_PASSWORD.Dock = DockStyle.Fill
+        '
+        'TabPage7
+        '
+        Me.TabPage7.Text = "Microsoft Azure"
+        Me.TabPage7.Controls.Add(Me.TableLayoutPanel7)
+        Me.TableLayoutPanel7.ColumnCount = 2
+        Me.TableLayoutPanel7.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel7.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel7.Dock = DockStyle.Fill
+        Me.TableLayoutPanel7.Controls.AddRange(New Control() {Me.Label16, Me.CLOUD_MICROSOFT_AZURE_ACCOUNT, Me.CLOUD_MICROSOFT_AZURE_ACCESS_KEY})
+        Me.TableLayoutPanel7.SetRowSpan(Me.Label16, 2)
+        Me.Label16.AutoSize = True
+        Me.Label16.Text = "Account and access key"
+        Me.CLOUD_MICROSOFT_AZURE_ACCOUNT.Dock = DockStyle.Fill
+        Me.CLOUD_MICROSOFT_AZURE_ACCESS_KEY.Dock = DockStyle.Fill
+        '
+        'TabPage8
+        '
+        Me.TabPage8.Text = "TabPage8"
+        Me.TabPage8.Controls.AddRange(New Control() {Me.Label19, Me.Label18, Me.TextBox1, Me.Label17})
+        Me.Label17.Dock = DockStyle.Top
+        Me.Label17.Text = "Label17"
+        Me.TextBox1.Dock = DockStyle.Top
+        Me.Label18.Dock = DockStyle.Top
+        Me.Label18.Text = "Label18"
+        Me.Label19.Dock = DockStyle.Top
+        Me.Label19.Text = "Label19"
+        '
+        'TabPage9
+        '
+        Me.TabPage9.Text = "TabPage9"
+        Me.TabPage9.Controls.AddRange(New Control() {Me.TextBox3, Me.Label20, Me.TextBox2})
+        Me.TextBox2.Dock = DockStyle.Top
+        Me.Label20.Dock = DockStyle.Top
+        Me.Label20.Text = "Label20"
+        Me.TextBox3.Dock = DockStyle.Top
+        '
+        'TabPage10
+        '
+        Me.TabPage10.Text = "TabPage10"
+        Me.TabPage10.Controls.AddRange(New Control() {Me.TextBox6, Me.Label24, Me.Label23, Me.TextBox5, Me.TextBox4})
+        Me.TextBox4.Dock = DockStyle.Top
+        Me.TextBox5.Dock = DockStyle.Top
+        Me.Label23.Dock = DockStyle.Top
+        Me.Label23.Text = "Label23"
+        Me.Label24.Dock = DockStyle.Top
+        Me.Label24.Text = "Label24"
+        Me.TextBox6.Dock = DockStyle.Top
+        '
+        'TabPage11
+        '
+        Me.TabPage11.Text = "TabPage11"
+        Me.TabPage11.Controls.AddRange(New Control() {Me.TextBox9, Me.Label27, Me.Label26, Me.TextBox8, Me.TextBox7, Me.Label25})
+        Me.Label25.Dock = DockStyle.Top
+        Me.Label25.Text = "Label25"
+        Me.TextBox7.Dock = DockStyle.Top
+        Me.TextBox8.Dock = DockStyle.Top
+        Me.Label26.Dock = DockStyle.Top
+        Me.Label26.Text = "Label26"
+        Me.Label27.Dock = DockStyle.Top
+        Me.Label27.Text = "Label27"
+        Me.TextBox9.Dock = DockStyle.Top
+        '
+        'TabPage12
+        '
+        Me.TabPage12.Text = "TabPage12"
+        Me.TabPage12.Controls.AddRange(New Control() {Me.TextBox13, Me.Label31, Me.Label30, Me.TextBox12, Me.TextBox11, Me.Label29, Me.Label28, Me.TextBox10})
+        Me.TextBox10.Dock = DockStyle.Top
+        Me.Label28.Dock = DockStyle.Top
+        Me.Label28.Text = "Label28"
+        Me.Label29.Dock = DockStyle.Top
+        Me.Label29.Text = "Label29"
+        Me.TextBox11.Dock = DockStyle.Top
+        Me.TextBox12.Dock = DockStyle.Top
+        Me.Label30.Dock = DockStyle.Top
+        Me.Label30.Text = "Label30"
+        Me.Label31.Dock = DockStyle.Top
+        Me.Label31.Text = "Label31"
+        Me.TextBox13.Dock = DockStyle.Top
+        '
+        'TabPage13
+        '
+        Me.TabPage13.Text = "TabPage13"
+        Me.TabPage13.Controls.AddRange(New Control() {Me.TextBox14, Me.Label32})
+        Me.Label32.Dock = DockStyle.Top
+        Me.Label32.Text = "Label32"
+        Me.TextBox14.Dock = DockStyle.Top
+        '
+        'TabPage14
+        '
+        Me.TabPage14.Text = "TabPage14"
+        '
+        'TabPage15
+        '
+        Me.TabPage15.Text = "TabPage15"
+        Me.TabPage15.Controls.Add(Me.TableLayoutPanel2)
+        Me.TableLayoutPanel2.ColumnCount = 2
+        Me.TableLayoutPanel2.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel2.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel2.Dock = DockStyle.Fill
+        Me.TableLayoutPanel2.Controls.AddRange(New Control() {Me.Label48, Me.TextBox15, Me.TextBox16})
+        Me.TableLayoutPanel2.SetRowSpan(Me.Label48, 2)
+        Me.Label48.AutoSize = True
+        Me.Label48.Text = "Label48"
+        Me.TextBox15.Dock = DockStyle.Fill
+        Me.TextBox16.Dock = DockStyle.Fill
+        '
+        'TabPage16
+        '
+        Me.TabPage16.Text = "Test"
+        Me.TabPage16.Controls.Add(Me.TableLayoutPanel8)
+        Me.TableLayoutPanel8.ColumnCount = 2
+        Me.TableLayoutPanel8.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel8.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel8.Dock = DockStyle.Fill
+        Me.TableLayoutPanel8.Controls.AddRange(New Control() {Me.Label47, Me.OPTIMISE, Me.LATENCY, Me.Label34, Me.DOWNLOAD, Me.Label35, Me.UPLOAD, Me.CONNECTIVITY, Me.Label15, Me.STORAGE_IMAGE, Me.bTest, Me.TEST_SIZE, Me.bRecalculate, Me.ProgressBar, Me.ProgressText})
+        Me.TableLayoutPanel8.SetRowSpan(Me.Label47, 2)
+        Me.Label47.AutoSize = True
+        Me.Label47.Text = "Optimisation and latency"
+        Me.OPTIMISE.Dock = DockStyle.Fill
+        Me.LATENCY.Dock = DockStyle.Fill
+        Me.Label34.AutoSize = True
+        Me.Label34.Text = "Download speed"
+        Me.DOWNLOAD.Dock = DockStyle.Fill
+        Me.Label35.AutoSize = True
+        Me.Label35.Text = "Upload speed"
+        Me.UPLOAD.Dock = DockStyle.Fill
+        Me.TableLayoutPanel8.SetColumnSpan(Me.CONNECTIVITY, 2)
+        Me.CONNECTIVITY.AutoSize = True
+        Me.Label15.AutoSize = True
+        Me.Label15.Text = "Storage image"
+        Me.STORAGE_IMAGE.Dock = DockStyle.Fill
+        Me.bTest.Text = "Test"
+        Me.TEST_SIZE.Dock = DockStyle.Fill
+        Me.bRecalculate.Text = "Recalculate"
+        Me.ProgressBar.Dock = DockStyle.Fill
+        Me.TableLayoutPanel8.SetColumnSpan(Me.ProgressText, 2)
+        Me.ProgressText.AutoSize = True
+        '
+        'TabPage17
+        '
+        Me.TabPage17.Text = "TabPage17"
+        Me.TabPage17.Controls.Add(Me.TableLayoutPanel9)
+        Me.TableLayoutPanel9.ColumnCount = 2
+        Me.TableLayoutPanel9.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel9.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel9.Dock = DockStyle.Fill
+        Me.TableLayoutPanel9.Controls.AddRange(New Control() {Me.Label37, Me.TextBox17, Me.Label38, Me.TextBox18, Me.Label74, Me.TextBox19, Me.TextBox20})
+        Me.Label37.AutoSize = True
+        Me.Label37.Text = "Label37"
+        Me.TextBox17.Dock = DockStyle.Fill
+        Me.Label38.AutoSize = True
+        Me.Label38.Text = "Label38"
+        Me.TextBox18.Dock = DockStyle.Fill
+        Me.TableLayoutPanel9.SetRowSpan(Me.Label74, 2)
+        Me.Label74.AutoSize = True
+        Me.Label74.Text = "Label74"
+        Me.TextBox19.Dock = DockStyle.Fill
+        Me.TextBox20.Dock = DockStyle.Fill
+        '
+        'TabPage18
+        '
+        Me.TabPage18.Text = "TabPage18"
+        '
+        'TabPage19
+        '
+        Me.TabPage19.Text = "Proxy"
+        Me.TabPage19.Controls.Add(Me.TableLayoutPanel11)
+        Me.TableLayoutPanel11.ColumnCount = 2
+        Me.TableLayoutPanel11.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel11.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel11.Dock = DockStyle.Fill
+        Me.TableLayoutPanel11.Controls.AddRange(New Control() {Me.Label72, Me.CLOUD_PROXY, Me.Label70, Me.CLOUD_PROXY_USERNAME, Me.Label75, Me.CLOUD_PROXY_PASSWORD, Me.Label69, Me.CLOUD_PROXY_DOMAIN})
+        Me.Label72.AutoSize = True
+        Me.Label72.Text = "Proxy"
+        Me.CLOUD_PROXY.Dock = DockStyle.Fill
+        Me.Label70.AutoSize = True
+        Me.Label70.Text = "Username"
+        Me.CLOUD_PROXY_USERNAME.Dock = DockStyle.Fill
+        Me.Label75.AutoSize = True
+        Me.Label75.Text = "Password"
+        Me.CLOUD_PROXY_PASSWORD.Dock = DockStyle.Fill
+        Me.Label69.AutoSize = True
+        Me.Label69.Text = "Domain"
+        Me.CLOUD_PROXY_DOMAIN.Dock = DockStyle.Fill
+        '
+        'TabPage20
+        '
+        Me.TabPage20.Text = "Windows share"
+        Me.TabPage20.Controls.Add(Me.TableLayoutPanel12)
+        Me.TableLayoutPanel12.ColumnCount = 2
+        Me.TableLayoutPanel12.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel12.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel12.Dock = DockStyle.Fill
+        Me.TableLayoutPanel12.Controls.AddRange(New Control() {Me.Label76, Me.CLOUD_WINDOWS_SHARE})
+        Me.Label76.AutoSize = True
+        Me.Label76.Text = "Share"
+        Me.CLOUD_WINDOWS_SHARE.Dock = DockStyle.Fill
+        '
+        'TabPage21
+        '
+        Me.TabPage21.Text = "WebDAV"
+        Me.TabPage21.Controls.Add(Me.TableLayoutPanel13)
+        Me.TableLayoutPanel13.ColumnCount = 2
+        Me.TableLayoutPanel13.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel13.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel13.Dock = DockStyle.Fill
+        Me.TableLayoutPanel13.Controls.AddRange(New Control() {Me.Label80, Me.CLOUD_WEBDAV_URL, Me.Label79, Me.CLOUD_WEBDAV_USERNAME, Me.Label78, Me.CLOUD_WEBDAV_PASSWORD, Me.Label77, Me.CLOUD_WEBDAV_DOMAIN})
+        Me.Label80.AutoSize = True
+        Me.Label80.Text = "URL"
+        Me.CLOUD_WEBDAV_URL.Dock = DockStyle.Fill
+        Me.Label79.AutoSize = True
+        Me.Label79.Text = "Username"
+        Me.CLOUD_WEBDAV_USERNAME.Dock = DockStyle.Fill
+        Me.Label78.AutoSize = True
+        Me.Label78.Text = "Password"
+        Me.CLOUD_WEBDAV_PASSWORD.Dock = DockStyle.Fill
+        Me.Label77.AutoSize = True
+        Me.Label77.Text = "Domain"
+        Me.CLOUD_WEBDAV_DOMAIN.Dock = DockStyle.Fill
+        '
+        'TabPage22
+        '
+        Me.TabPage22.Text = "FTP"
+        Me.TabPage22.Controls.Add(Me.TableLayoutPanel14)
+        Me.TableLayoutPanel14.ColumnCount = 2
+        Me.TableLayoutPanel14.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel14.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel14.Dock = DockStyle.Fill
+        Me.TableLayoutPanel14.Controls.AddRange(New Control() {Me.Label81, Me.CLOUD_FTP_URL, Me.Label84, Me.CLOUD_FTP_USERNAME, Me.CLOUD_FTP_PASSWORD, Me.CLOUD_FTP_PASSIVE})
+        Me.Label81.AutoSize = True
+        Me.Label81.Text = "URL"
+        Me.CLOUD_FTP_URL.Dock = DockStyle.Fill
+        Me.TableLayoutPanel14.SetRowSpan(Me.Label84, 2)
+        Me.Label84.AutoSize = True
+        Me.Label84.Text = "Username and password"
+        Me.CLOUD_FTP_USERNAME.Dock = DockStyle.Fill
+        Me.CLOUD_FTP_PASSWORD.Dock = DockStyle.Fill
+        Me.TableLayoutPanel14.SetColumnSpan(Me.CLOUD_FTP_PASSIVE, 2)
+        Me.CLOUD_FTP_PASSIVE.AutoSize = True
+        Me.CLOUD_FTP_PASSIVE.Text = "Passive mode"
+        '
+        'TabPage23
+        '
+        Me.TabPage23.Text = "CloudDrive"
+        Me.TabPage23.Controls.Add(Me.TableLayoutPanel15)
+        Me.TableLayoutPanel15.ColumnCount = 2
+        Me.TableLayoutPanel15.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel15.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel15.Dock = DockStyle.Fill
+        Me.TableLayoutPanel15.Controls.AddRange(New Control() {Me.Label88, Me.CLOUD_CLOUDDRIVE_USERNAME, Me.Label86, Me.CLOUD_CLOUDDRIVE_PASSWORD})
+        Me.Label88.AutoSize = True
+        Me.Label88.Text = "Username"
+        Me.CLOUD_CLOUDDRIVE_USERNAME.Dock = DockStyle.Fill
+        Me.Label86.AutoSize = True
+        Me.Label86.Text = "Password"
+        Me.CLOUD_CLOUDDRIVE_PASSWORD.Dock = DockStyle.Fill
+        '
+        'TabPage24
+        '
+        Me.TabPage24.Text = "Storage"
+        Me.TabPage24.Controls.Add(Me.TableLayoutPanel16)
+        Me.TableLayoutPanel16.ColumnCount = 2
+        Me.TableLayoutPanel16.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel16.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel16.Dock = DockStyle.Fill
+        Me.TableLayoutPanel16.AutoScroll = True
+        Me.TableLayoutPanel16.Controls.AddRange(New Control() {Me.Label36, Me.STORAGE_PROVIDER, Me.STORAGE_CLUSTER_SIZE, Me.Label82, Me.STORAGE_ENCRYPTION, Me.STORAGE_COMPRESSION, Me.Upload0, Me.Upload1, Me.Upload2, Me.Upload3, Me.Upload4, Me.Upload5, Me.Upload6, Me.Upload7, Me.Upload8, Me.Upload9, Me.Upload10, Me.Upload11, Me.Upload12, Me.Upload13, Me.Upload14, Me.Upload15, Me.Upload16, Me.Upload17, Me.Upload18, Me.Upload19, Me.Upload20, Me.Upload21, Me.Upload22, Me.Upload23})
+        Me.TableLayoutPanel16.SetRowSpan(Me.Label36, 2)
+        Me.Label36.AutoSize = True
+        Me.Label36.Text = "Storage provider and cluster size"
+        Me.STORAGE_PROVIDER.Dock = DockStyle.Fill
+        Me.STORAGE_CLUSTER_SIZE.Dock = DockStyle.Fill
+        Me.Label82.AutoSize = True
+        Me.Label82.Text = "Encryption"
+        Me.STORAGE_ENCRYPTION.Dock = DockStyle.Fill
+        Me.TableLayoutPanel16.SetColumnSpan(Me.STORAGE_COMPRESSION, 2)
+        Me.STORAGE_COMPRESSION.AutoSize = True
+        Me.STORAGE_COMPRESSION.Text = "Compression"
+        Me.Upload0.Text = "Upload 0:00"
+        Me.Upload1.Text = "Upload 1:00"
+        Me.Upload2.Text = "Upload 2:00"
+        Me.Upload3.Text = "Upload 3:00"
+        Me.Upload4.Text = "Upload 4:00"
+        Me.Upload5.Text = "Upload 5:00"
+        Me.Upload6.Text = "Upload 6:00"
+        Me.Upload7.Text = "Upload 7:00"
+        Me.Upload8.Text = "Upload 8:00"
+        Me.Upload9.Text = "Upload 9:00"
+        Me.Upload10.Text = "Upload 10:00"
+        Me.Upload11.Text = "Upload 11:00"
+        Me.Upload12.Text = "Upload 12:00"
+        Me.Upload13.Text = "Upload 13:00"
+        Me.Upload14.Text = "Upload 14:00"
+        Me.Upload15.Text = "Upload 15:00"
+        Me.Upload16.Text = "Upload 16:00"
+        Me.Upload17.Text = "Upload 17:00"
+        Me.Upload18.Text = "Upload 18:00"
+        Me.Upload19.Text = "Upload 19:00"
+        Me.Upload20.Text = "Upload 20:00"
+        Me.Upload21.Text = "Upload 21:00"
+        Me.Upload22.Text = "Upload 22:00"
+        Me.Upload23.Text = "Upload 23:00"
+        '
+        'TabPage25
+        '
+        Me.TabPage25.Text = "Files"
+        Me.TabPage25.Controls.Add(Me.TableLayoutPanel17)
+        Me.TableLayoutPanel17.ColumnCount = 2
+        Me.TableLayoutPanel17.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel17.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel17.Dock = DockStyle.Fill
+        Me.TableLayoutPanel17.Controls.AddRange(New Control() {Me.Label85, Me.STORAGE_FILESYSTEM_INCLUDE, Me.Label89, Me.STORAGE_FILESYSTEM_EXCLUDE})
+        Me.Label85.AutoSize = True
+        Me.Label85.Text = "Include"
+        Me.STORAGE_FILESYSTEM_INCLUDE.Dock = DockStyle.Fill
+        Me.Label89.AutoSize = True
+        Me.Label89.Text = "Exclude"
+        Me.STORAGE_FILESYSTEM_EXCLUDE.Dock = DockStyle.Fill
+        '
+        'TabPage26
+        '
+        Me.TabPage26.Text = "Database"
+        Me.TabPage26.Controls.Add(Me.TableLayoutPanel18)
+        Me.TableLayoutPanel18.ColumnCount = 2
+        Me.TableLayoutPanel18.ColumnStyles.Add(New ColumnStyle())
+        Me.TableLayoutPanel18.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel18.Dock = DockStyle.Fill
+        Me.TableLayoutPanel18.Controls.AddRange(New Control() {Me.Label90, Me.STORAGE_DATABASE_TYPE, Me.STORAGE_DATABASE_SERVER, Me.Label94, Me.STORAGE_DATABASE_NAME, Me.Label93, Me.STORAGE_DATABASE_USERNAME, Me.STORAGE_DATABASE_PASSWORD})
+        Me.TableLayoutPanel18.SetRowSpan(Me.Label90, 2)
+        Me.Label90.AutoSize = True
+        Me.Label90.Text = "Type and server"
+        Me.STORAGE_DATABASE_TYPE.Dock = DockStyle.Fill
+        Me.STORAGE_DATABASE_SERVER.Dock = DockStyle.Fill
+        Me.Label94.AutoSize = True
+        Me.Label94.Text = "Database name"
+        Me.STORAGE_DATABASE_NAME.Dock = DockStyle.Fill
+        Me.TableLayoutPanel18.SetRowSpan(Me.Label93, 2)
+        Me.Label93.AutoSize = True
+        Me.Label93.Text = "Username and password"
+        Me.STORAGE_DATABASE_USERNAME.Dock = DockStyle.Fill
+        Me.STORAGE_DATABASE_PASSWORD.Dock = DockStyle.Fill
+
+        '
+        'Main
+        '
+        Me.ClientSize = New System.Drawing.Size(600, 420)
+        Me.Controls.Add(Me.TabControl1)
+        Me.Controls.Add(Me.Panel1)
+        Me.Text = "Configuration"
+        Me.ResumeLayout(False)
+    End Sub
 End Class

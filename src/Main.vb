@@ -419,4 +419,18 @@ Partial Public Class Main
     ''' `bChanged` starts as `False`, as every Boolean field does.
     ''' </summary>
     Dim bChanged As Boolean
+
+    ' Steps TabControl1 one page forward (Next) or back (Back) and stays put at either end.
+    Private Sub bNext_Click(sender As Object, e As EventArgs) Handles bNext.Click, bBack.Click
+        Dim iTab As Integer = TabControl1.SelectedIndex + If(sender Is bNext, 1, -1)
+        If iTab < 0 OrElse iTab >= TabControl1.TabCount Then Return
+        iPreviousTab = TabControl1.SelectedIndex
+        iCurrentTab = iTab
+        TabControl1.SelectedIndex = iTab
+    End Sub
+
+    Private Sub bCancel_Click(sender As Object, e As EventArgs) Handles bCancel.Click
+        bCancelled = True
+        Close()
+    End Sub
 End Class

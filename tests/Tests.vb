@@ -15,6 +15,69 @@ Module Tests
         Check(TypeOf form Is Global.Configuration.Main, "main form is " & If(form Is Nothing, "Nothing", form.GetType().FullName))
     End Sub
 
+    Const Members As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+
+    ' Reads one of Main's controls (a WithEvents property) or state fields by name.
+    Function Member(form As Form, name As String) As Object
+        Dim prop As PropertyInfo = form.GetType().GetProperty(name, Members)
+        If prop IsNot Nothing Then Return prop.GetValue(form, Nothing)
+        Return form.GetType().GetField(name, Members).GetValue(form)
+    End Function
+
+    Function Pages(form As Form) As TabControl
+        Return CType(Member(form, "TabControl1"), TabControl)
+    End Function
+
+    Sub Click(form As Form, button As String)
+        CType(Member(form, button), Button).PerformClick()
+    End Sub
+
+    Sub MainPagesHoldTheirControls()
+        Using form As Form = StartMainForm()
+            For i As Integer = 1 To 26
+                Check(Pages(form).TabPages(i - 1) Is Member(form, "TabPage" & i), "page " & i & " out of order")
+            Next
+            Dim placed As Integer
+            For Each prop As PropertyInfo In form.GetType().GetProperties(Members)
+                Dim control As Control = TryCast(If(prop.DeclaringType Is form.GetType(), prop.GetValue(form, Nothing), Nothing), Control)
+                If control Is Nothing Then Continue For
+                Check(control.FindForm() Is form, prop.Name & " is not in the window")
+                placed += 1
+            Next
+            Check(placed >= 225, placed & " controls placed")
+        End Using
+    End Sub
+
+    Sub NextThenBackMovesPageAndIndexes()
+        Using form As Form = StartMainForm()
+            form.Show()
+            Click(form, "bNext")
+            Check(Pages(form).SelectedIndex = 1 AndAlso Member(form, "iCurrentTab") = 1 AndAlso Member(form, "iPreviousTab") = 0, "Next did not reach page 2")
+            Click(form, "bBack")
+            Check(Pages(form).SelectedIndex = 0 AndAlso Member(form, "iCurrentTab") = 0 AndAlso Member(form, "iPreviousTab") = 1, "Back did not return to page 1")
+        End Using
+    End Sub
+
+    Sub BackOnFirstAndNextOnLastStayPut()
+        Using form As Form = StartMainForm()
+            form.Show()
+            Click(form, "bBack")
+            Check(Pages(form).SelectedIndex = 0 AndAlso Member(form, "iCurrentTab") = 0, "Back left the first page")
+            Dim last As Integer = Pages(form).TabCount - 1
+            For i As Integer = 1 To last + 1
+                Click(form, "bNext")
+            Next
+            Check(Pages(form).SelectedIndex = last AndAlso Member(form, "iCurrentTab") = last, "Next left the last page")
+        End Using
+    End Sub
+
+    Sub CancelClosesTheWindow()
+        Dim form As Form = StartMainForm()
+        form.Show()
+        Click(form, "bCancel")
+        Check(Member(form, "bCancelled") AndAlso form.IsDisposed, "Cancel did not close the window")
+    End Sub
+
     Sub Check(condition As Boolean, message As String)
         If Not condition Then Throw New Exception(message)
     End Sub
@@ -22,7 +85,11 @@ Module Tests
     <STAThread()>
     Function Main() As Integer
         Dim tests As New List(Of Action) From {
-            AddressOf StartCreatesMainAsMainForm
+            AddressOf StartCreatesMainAsMainForm,
+            AddressOf MainPagesHoldTheirControls,
+            AddressOf NextThenBackMovesPageAndIndexes,
+            AddressOf BackOnFirstAndNextOnLastStayPut,
+            AddressOf CancelClosesTheWindow
         }
         Dim passed As Integer, failed As Integer
         For Each test As Action In tests
