@@ -310,11 +310,7 @@ Partial Class Main
         'TabPage1
         '
         Me.TabPage1.Text = "Provider"
-        Me.TabPage1.Controls.Add(Me.TableLayoutPanel1)
-        Me.TableLayoutPanel1.ColumnCount = 2
-        Me.TableLayoutPanel1.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel1.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel1.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage1, Me.TableLayoutPanel1)
         Me.TableLayoutPanel1.Controls.AddRange(New Control() {Me.Label1, Me.Label2, Me.CLOUD_PROVIDER, Me.textCLOUD_BUCKET, Me.CLOUD_BUCKET})
         Me.TableLayoutPanel1.SetColumnSpan(Me.Label1, 2)
         Me.Label1.AutoSize = True
@@ -329,11 +325,7 @@ Partial Class Main
         'TabPage2
         '
         Me.TabPage2.Text = "TabPage2"
-        Me.TabPage2.Controls.Add(Me.TableLayoutPanel10)
-        Me.TableLayoutPanel10.ColumnCount = 2
-        Me.TableLayoutPanel10.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel10.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel10.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage2, Me.TableLayoutPanel10)
         Me.TableLayoutPanel10.AutoScroll = True
         Me.TableLayoutPanel10.Controls.AddRange(New Control() {Me.Label68, Me.Label67, Me.Label66, Me.Label65, Me.Label64, Me.Label63, Me.Label62, Me.Label61, Me.Label60, Me.Label59, Me.Label55, Me.Label54, Me.Label53, Me.Label52, Me.Label51, Me.Label50, Me.Label49, Me.Label39, Me.Label3})
         Me.Label68.Text = "Label68"
@@ -359,11 +351,7 @@ Partial Class Main
         'TabPage3
         '
         Me.TabPage3.Text = "Amazon S3"
-        Me.TabPage3.Controls.Add(Me.TableLayoutPanel3)
-        Me.TableLayoutPanel3.ColumnCount = 2
-        Me.TableLayoutPanel3.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel3.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel3.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage3, Me.TableLayoutPanel3)
         Me.TableLayoutPanel3.Controls.AddRange(New Control() {Me.Label4, Me.CLOUD_AMAZON_S3_ID, Me.CLOUD_AMAZON_S3_KEY, Me.Label87, Me.CLOUD_AMAZON_S3_REGION, Me.CLOUD_AMAZON_S3_ENDPOINT, Me.CLOUD_AMAZON_S3_REDUCED})
         Me.TableLayoutPanel3.SetRowSpan(Me.Label4, 2)
         Me.Label4.AutoSize = True
@@ -382,11 +370,7 @@ Partial Class Main
         'TabPage4
         '
         Me.TabPage4.Text = "Rackspace"
-        Me.TabPage4.Controls.Add(Me.TableLayoutPanel4)
-        Me.TableLayoutPanel4.ColumnCount = 2
-        Me.TableLayoutPanel4.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel4.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel4.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage4, Me.TableLayoutPanel4)
         Me.TableLayoutPanel4.Controls.AddRange(New Control() {Me.Label8, Me.CLOUD_RACKSPACE_USERNAME, Me.CLOUD_RACKSPACE_API_KEY})
         Me.TableLayoutPanel4.SetRowSpan(Me.Label8, 2)
         Me.Label8.AutoSize = True
@@ -397,11 +381,7 @@ Partial Class Main
         'TabPage5
         '
         Me.TabPage5.Text = "EMC Atmos"
-        Me.TabPage5.Controls.Add(Me.TableLayoutPanel5)
-        Me.TableLayoutPanel5.ColumnCount = 2
-        Me.TableLayoutPanel5.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel5.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel5.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage5, Me.TableLayoutPanel5)
         Me.TableLayoutPanel5.Controls.AddRange(New Control() {Me.Label10, Me.CLOUD_EMC_ATMOS_FULL_TOKEN_ID, Me.CLOUD_EMC_ATMOS_SHARED_SECRET, Me.Label95, Me.CLOUD_EMC_ATMOS_ENDPOINT, Me.CLOUD_EMC_ATMOS_PORT})
         Me.TableLayoutPanel5.SetRowSpan(Me.Label10, 2)
         Me.Label10.AutoSize = True
@@ -417,11 +397,7 @@ Partial Class Main
         'TabPage6
         '
         Me.TabPage6.Text = "Nirvanix"
-        Me.TabPage6.Controls.Add(Me.TableLayoutPanel6)
-        Me.TableLayoutPanel6.ColumnCount = 2
-        Me.TableLayoutPanel6.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel6.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel6.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage6, Me.TableLayoutPanel6)
         Me.TableLayoutPanel6.Controls.AddRange(New Control() {Me.Label11, Me.CLOUD_NIRVANIX_APP_NAME, Me.Label13, Me.CLOUD_NIRVANIX_APP_KEY, Me.Label14, Me.CLOUD_NIRVANIX_USERNAME, Me.CLOUD_NIRVANIX_PASSWORD})
         Me.Label11.AutoSize = True
         Me.Label11.Text = "Application name"
@@ -438,11 +414,7 @@ Partial Class Main
         'TabPage7
         '
         Me.TabPage7.Text = "Microsoft Azure"
-        Me.TabPage7.Controls.Add(Me.TableLayoutPanel7)
-        Me.TableLayoutPanel7.ColumnCount = 2
-        Me.TableLayoutPanel7.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel7.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel7.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage7, Me.TableLayoutPanel7)
         Me.TableLayoutPanel7.Controls.AddRange(New Control() {Me.Label16, Me.CLOUD_MICROSOFT_AZURE_ACCOUNT, Me.CLOUD_MICROSOFT_AZURE_ACCESS_KEY})
         Me.TableLayoutPanel7.SetRowSpan(Me.Label16, 2)
         Me.Label16.AutoSize = True
@@ -529,11 +501,7 @@ Partial Class Main
         'TabPage15
         '
         Me.TabPage15.Text = "TabPage15"
-        Me.TabPage15.Controls.Add(Me.TableLayoutPanel2)
-        Me.TableLayoutPanel2.ColumnCount = 2
-        Me.TableLayoutPanel2.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel2.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel2.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage15, Me.TableLayoutPanel2)
         Me.TableLayoutPanel2.Controls.AddRange(New Control() {Me.Label48, Me.TextBox15, Me.TextBox16})
         Me.TableLayoutPanel2.SetRowSpan(Me.Label48, 2)
         Me.Label48.AutoSize = True
@@ -544,11 +512,7 @@ Partial Class Main
         'TabPage16
         '
         Me.TabPage16.Text = "Test"
-        Me.TabPage16.Controls.Add(Me.TableLayoutPanel8)
-        Me.TableLayoutPanel8.ColumnCount = 2
-        Me.TableLayoutPanel8.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel8.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel8.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage16, Me.TableLayoutPanel8)
         Me.TableLayoutPanel8.Controls.AddRange(New Control() {Me.Label47, Me.OPTIMISE, Me.LATENCY, Me.Label34, Me.DOWNLOAD, Me.Label35, Me.UPLOAD, Me.CONNECTIVITY, Me.Label15, Me.STORAGE_IMAGE, Me.bTest, Me.TEST_SIZE, Me.bRecalculate, Me.ProgressBar, Me.ProgressText})
         Me.TableLayoutPanel8.SetRowSpan(Me.Label47, 2)
         Me.Label47.AutoSize = True
@@ -576,11 +540,7 @@ Partial Class Main
         'TabPage17
         '
         Me.TabPage17.Text = "TabPage17"
-        Me.TabPage17.Controls.Add(Me.TableLayoutPanel9)
-        Me.TableLayoutPanel9.ColumnCount = 2
-        Me.TableLayoutPanel9.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel9.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel9.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage17, Me.TableLayoutPanel9)
         Me.TableLayoutPanel9.Controls.AddRange(New Control() {Me.Label37, Me.TextBox17, Me.Label38, Me.TextBox18, Me.Label74, Me.TextBox19, Me.TextBox20})
         Me.Label37.AutoSize = True
         Me.Label37.Text = "Label37"
@@ -601,11 +561,7 @@ Partial Class Main
         'TabPage19
         '
         Me.TabPage19.Text = "Proxy"
-        Me.TabPage19.Controls.Add(Me.TableLayoutPanel11)
-        Me.TableLayoutPanel11.ColumnCount = 2
-        Me.TableLayoutPanel11.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel11.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel11.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage19, Me.TableLayoutPanel11)
         Me.TableLayoutPanel11.Controls.AddRange(New Control() {Me.Label72, Me.CLOUD_PROXY, Me.Label70, Me.CLOUD_PROXY_USERNAME, Me.Label75, Me.CLOUD_PROXY_PASSWORD, Me.Label69, Me.CLOUD_PROXY_DOMAIN})
         Me.Label72.AutoSize = True
         Me.Label72.Text = "Proxy"
@@ -623,11 +579,7 @@ Partial Class Main
         'TabPage20
         '
         Me.TabPage20.Text = "Windows share"
-        Me.TabPage20.Controls.Add(Me.TableLayoutPanel12)
-        Me.TableLayoutPanel12.ColumnCount = 2
-        Me.TableLayoutPanel12.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel12.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel12.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage20, Me.TableLayoutPanel12)
         Me.TableLayoutPanel12.Controls.AddRange(New Control() {Me.Label76, Me.CLOUD_WINDOWS_SHARE})
         Me.Label76.AutoSize = True
         Me.Label76.Text = "Share"
@@ -636,11 +588,7 @@ Partial Class Main
         'TabPage21
         '
         Me.TabPage21.Text = "WebDAV"
-        Me.TabPage21.Controls.Add(Me.TableLayoutPanel13)
-        Me.TableLayoutPanel13.ColumnCount = 2
-        Me.TableLayoutPanel13.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel13.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel13.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage21, Me.TableLayoutPanel13)
         Me.TableLayoutPanel13.Controls.AddRange(New Control() {Me.Label80, Me.CLOUD_WEBDAV_URL, Me.Label79, Me.CLOUD_WEBDAV_USERNAME, Me.Label78, Me.CLOUD_WEBDAV_PASSWORD, Me.Label77, Me.CLOUD_WEBDAV_DOMAIN})
         Me.Label80.AutoSize = True
         Me.Label80.Text = "URL"
@@ -658,11 +606,7 @@ Partial Class Main
         'TabPage22
         '
         Me.TabPage22.Text = "FTP"
-        Me.TabPage22.Controls.Add(Me.TableLayoutPanel14)
-        Me.TableLayoutPanel14.ColumnCount = 2
-        Me.TableLayoutPanel14.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel14.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel14.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage22, Me.TableLayoutPanel14)
         Me.TableLayoutPanel14.Controls.AddRange(New Control() {Me.Label81, Me.CLOUD_FTP_URL, Me.Label84, Me.CLOUD_FTP_USERNAME, Me.CLOUD_FTP_PASSWORD, Me.CLOUD_FTP_PASSIVE})
         Me.Label81.AutoSize = True
         Me.Label81.Text = "URL"
@@ -679,11 +623,7 @@ Partial Class Main
         'TabPage23
         '
         Me.TabPage23.Text = "CloudDrive"
-        Me.TabPage23.Controls.Add(Me.TableLayoutPanel15)
-        Me.TableLayoutPanel15.ColumnCount = 2
-        Me.TableLayoutPanel15.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel15.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel15.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage23, Me.TableLayoutPanel15)
         Me.TableLayoutPanel15.Controls.AddRange(New Control() {Me.Label88, Me.CLOUD_CLOUDDRIVE_USERNAME, Me.Label86, Me.CLOUD_CLOUDDRIVE_PASSWORD})
         Me.Label88.AutoSize = True
         Me.Label88.Text = "Username"
@@ -695,11 +635,7 @@ Partial Class Main
         'TabPage24
         '
         Me.TabPage24.Text = "Storage"
-        Me.TabPage24.Controls.Add(Me.TableLayoutPanel16)
-        Me.TableLayoutPanel16.ColumnCount = 2
-        Me.TableLayoutPanel16.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel16.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel16.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage24, Me.TableLayoutPanel16)
         Me.TableLayoutPanel16.AutoScroll = True
         Me.TableLayoutPanel16.Controls.AddRange(New Control() {Me.Label36, Me.STORAGE_PROVIDER, Me.STORAGE_CLUSTER_SIZE, Me.Label82, Me.STORAGE_ENCRYPTION, Me.STORAGE_COMPRESSION, Me.Upload0, Me.Upload1, Me.Upload2, Me.Upload3, Me.Upload4, Me.Upload5, Me.Upload6, Me.Upload7, Me.Upload8, Me.Upload9, Me.Upload10, Me.Upload11, Me.Upload12, Me.Upload13, Me.Upload14, Me.Upload15, Me.Upload16, Me.Upload17, Me.Upload18, Me.Upload19, Me.Upload20, Me.Upload21, Me.Upload22, Me.Upload23})
         Me.TableLayoutPanel16.SetRowSpan(Me.Label36, 2)
@@ -741,11 +677,7 @@ Partial Class Main
         'TabPage25
         '
         Me.TabPage25.Text = "Files"
-        Me.TabPage25.Controls.Add(Me.TableLayoutPanel17)
-        Me.TableLayoutPanel17.ColumnCount = 2
-        Me.TableLayoutPanel17.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel17.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel17.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage25, Me.TableLayoutPanel17)
         Me.TableLayoutPanel17.Controls.AddRange(New Control() {Me.Label85, Me.STORAGE_FILESYSTEM_INCLUDE, Me.Label89, Me.STORAGE_FILESYSTEM_EXCLUDE})
         Me.Label85.AutoSize = True
         Me.Label85.Text = "Include"
@@ -757,11 +689,7 @@ Partial Class Main
         'TabPage26
         '
         Me.TabPage26.Text = "Database"
-        Me.TabPage26.Controls.Add(Me.TableLayoutPanel18)
-        Me.TableLayoutPanel18.ColumnCount = 2
-        Me.TableLayoutPanel18.ColumnStyles.Add(New ColumnStyle())
-        Me.TableLayoutPanel18.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel18.Dock = DockStyle.Fill
+        TwoColumns(Me.TabPage26, Me.TableLayoutPanel18)
         Me.TableLayoutPanel18.Controls.AddRange(New Control() {Me.Label90, Me.STORAGE_DATABASE_TYPE, Me.STORAGE_DATABASE_SERVER, Me.Label94, Me.STORAGE_DATABASE_NAME, Me.Label93, Me.STORAGE_DATABASE_USERNAME, Me.STORAGE_DATABASE_PASSWORD})
         Me.TableLayoutPanel18.SetRowSpan(Me.Label90, 2)
         Me.Label90.AutoSize = True
@@ -785,5 +713,14 @@ Partial Class Main
         Me.Controls.Add(Me.Panel1)
         Me.Text = "Configuration"
         Me.ResumeLayout(False)
+    End Sub
+
+    'Puts a two-column table (labels left, fields filling the rest) on a page.
+    Private Shared Sub TwoColumns(page As TabPage, table As TableLayoutPanel)
+        page.Controls.Add(table)
+        table.ColumnCount = 2
+        table.ColumnStyles.Add(New ColumnStyle())
+        table.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
+        table.Dock = DockStyle.Fill
     End Sub
 End Class
