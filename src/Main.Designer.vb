@@ -275,12 +275,199 @@ Partial Class Main
         Me.Label93 = New Label()
         Me.STORAGE_DATABASE_USERNAME = New TextBox()
         Me.STORAGE_DATABASE_PASSWORD = New TextBox()
+        Me.tpProject = New TabPage()
+        Me.Label12 = New Label()
+        Me.tbProjectTitle = New TextBox()
+        Me.Label22 = New Label()
+        Me.tbProjectName = New TextBox()
+        Me.tpPortal = New TabPage()
+        Me.Label21 = New Label()
+        Me.tbPortalTenantName = New TextBox()
+        Me.Label56 = New Label()
+        Me.tbPortalTitle = New TextBox()
+        Me.Label57 = New Label()
+        Me.tbPortalSupportCert = New TextBox()
+        Me.Label58 = New Label()
+        Me.tbPortalAdminCert = New TextBox()
+        Me.tpSharePoint = New TabPage()
+        Me.Label73 = New Label()
+        Me.Label71 = New Label()
+        Me.tbAppPassword = New TextBox()
+        Me.tpDevPortal = New TabPage()
+        Me.lblTitle = New Label()
+        Me.Label91 = New Label()
+        Me.tbDevPortalAPIEndpoint = New TextBox()
+        Me.tpDatabase = New TabPage()
+        Me.Label92 = New Label()
+        Me.tbMasterDatabaseServer = New TextBox()
+        Me.Label83 = New Label()
+        Me.tbMasterDatabaseCatalog = New TextBox()
+        Me.Label5 = New Label()
+        Me.tbMasterDatabaseUser = New TextBox()
+        Me.Label33 = New Label()
+        Me.tbMasterDatabasePassword = New TextBox()
+        Me.txtWebServerProduct = New TextBox()
+        Me.cbWebServerSSLCertificate = New ComboBox()
+        Me.txtWebServerCORS = New TextBox()
+        Me.txtWebServerSMTPPassword = New TextBox()
+        Me.btnWebServerControllerBrowse = New Button()
+        Me.Panel4 = New Panel()
+        Me.txtWebServerHealthCheckDirectory = New TextBox()
+        Me.Button2 = New Button()
+        Me.Panel6 = New Panel()
+        Me.txtWebServerCustomerWebSitesDirectory = New TextBox()
+        Me.Button3 = New Button()
+        Me.tabSectionWebCustomer = New TabControl()
+        Me.tabPagePayment = New TabPage()
+        Me.tableLayoutPanelPrimaryControls = New TableLayoutPanel()
+        Me.LabelPM = New Label()
+        Me.LabelPO1 = New Label()
+        Me.TextBoxPaymentOptions = New TextBox()
+        Me.tableLayoutPanelSecondaryControls = New TableLayoutPanel()
+        Me.LabelPM2 = New Label()
+        Me.TextBoxPaymentMessage = New TextBox()
+        Me.tabPageLocalisation = New TabPage()
+        Me.tableLayoutPanelDetailView = New TableLayoutPanel()
+        Me.LabelID = New Label()
+        Me.TextBoxID = New TextBox()
+        Me.LabelCurrency = New Label()
+        Me.TextBoxCurrency = New TextBox()
+        Me.tabPageSales = New TabPage()
+        Me.tableLayoutPanelListView = New TableLayoutPanel()
+        Me.LabelSI1 = New Label()
+        Me.TextBoxDefaultSalesIDText = New TextBox()
+        Me.LabelT = New Label()
+        Me.TextBoxThanks = New TextBox()
+        Me.LabelT2 = New Label()
+        Me.TextBoxTerms = New TextBox()
+        Me.tabPageCommunication = New TabPage()
+        Me.tableLayoutPanelEditExtend = New TableLayoutPanel()
+        Me.LabelFrom_CUS = New Label()
+        Me.TextBoxFrom_Customers = New TextBox()
+        Me.TextBoxFrom_System = New TextBox()
+        Me.tableLayoutPanelEditEnhance = New TableLayoutPanel()
+        Me.LabelSA = New Label()
+        Me.TextBoxServerAddress = New TextBox()
+        Me.TextBoxSA2 = New TextBox()
+        Me.tabCloud = New TabPage()
+        Me.tlpCL = New TableLayoutPanel()
+        Me.lblCL = New Label()
+        Me.lblAPI = New Label()
+        Me.tbAPI = New TextBox()
+        Me.lblKeyCL = New Label()
+        Me.tbKeyCL = New TextBox()
+        Me.lblSecret = New Label()
+        Me.tbSecret = New TextBox()
+        Me.lblVersion = New Label()
+        Me.lblInfo = New Label()
+        Me.lblNote = New Label()
+        Me.tabRTR = New TabPage()
+        Me.tlpRTR = New TableLayoutPanel()
+        Me.lblSecuRPC = New Label()
+        Me.lblKeyRTR = New Label()
+        Me.tbKeyRTR = New TextBox()
+        Me.lblSecretRTR = New Label()
+        Me.tbSecretRTR = New TextBox()
+        Me.lblKeyBO = New Label()
+        Me.lblMMI = New Label()
+        Me.lblSecretMMI = New Label()
+        Me.tabP2P = New TabPage()
+        Me.lblKeyP2P = New Label()
+        Me.lblKeyV2 = New Label()
+        Me.tbKeyV2 = New TextBox()
+        Me.lblSecretV2 = New Label()
+        Me.lblPeers = New Label()
+        Me.lblDuration = New Label()
+        Me.lblBestView = New Label()
+        Me.tabCustomActions = New TabPage()
+        Me.tlpCustomActions = New TableLayoutPanel()
+        Me.Label41 = New Label()
+        Me.cboIgnoreKeysPolicy = New ComboBox()
+        Me.Label40 = New Label()
+        Me.cboSyncActionsDirection = New ComboBox()
+        Me.Label42 = New Label()
+        Me.txtdiffmergeprimary = New TextBox()
+        Me.Label43 = New Label()
+        Me.txtdiffmergesecondary = New TextBox()
+        Me.Label44 = New Label()
+        Me.txtdiffmergethirdfile = New TextBox()
+        Me.Label46 = New Label()
+        Me.txtBaseFile = New TextBox()
+        Me.btnOK = New Button()
+        Me.btnCancel = New Button()
+        Me.tabDiffMerge = New TabPage()
+        Me.tlpDiffMerge = New TableLayoutPanel()
+        Me.Label7 = New Label()
+        Me.txtDiffMergeTool = New TextBox()
+        Me.Label6 = New Label()
+        Me.txtDiffMergeArguments = New TextBox()
+        Me.Label9 = New Label()
+        Me.txtDiffMergeBaseFile = New TextBox()
+        Me.Label45 = New Label()
+        Me.txtDiffMerge1stFile = New TextBox()
+        Me.txtDiffMerge2ndFile = New TextBox()
+        Me.txtDiffMerge3rdFile = New TextBox()
+        Me.tbPollingSourceProbe = New TabPage()
+        Me.tlp28 = New TableLayoutPanel()
+        Me.lbl900 = New Label()
+        Me.cmbDiskCache = New ComboBox()
+        Me.lbl901 = New Label()
+        Me.txtDiskCacheDrive = New TextBox()
+        Me.lbl902 = New Label()
+        Me.cmbDiskCacheSize = New ComboBox()
+        Me.chk901 = New CheckBox()
+        Me.chk902 = New CheckBox()
+        Me.chk903 = New CheckBox()
+        Me.tlp29 = New TableLayoutPanel()
+        Me.lbl903 = New Label()
+        Me.txtProbeName = New TextBox()
+        Me.lbl904 = New Label()
+        Me.txtProbeLocation = New TextBox()
+        Me.lbl905 = New Label()
+        Me.cmbPollingSourceProbeDestination = New ComboBox()
+        Me.chk1201 = New CheckBox()
+        Me.chk1202 = New CheckBox()
+        Me.chk1203 = New CheckBox()
+        Me.chk1204 = New CheckBox()
+        Me.chk1205 = New CheckBox()
+        Me.chk502 = New CheckBox()
+        Me.chk503 = New CheckBox()
+        Me.chk701 = New CheckBox()
+        Me.chk702 = New CheckBox()
+        Me.chk703 = New CheckBox()
+        Me.chk704 = New CheckBox()
+        Me.chk705 = New CheckBox()
+        Me.chk706 = New CheckBox()
+        Me.TabPageServices = New TabPage()
+        Me.TableLayoutPanel19 = New TableLayoutPanel()
+        Me.cboEnvVersion = New ComboBox()
+        Me.cboEnvBuild = New ComboBox()
+        Me.lblReadOnlyList = New Label()
+        Me.cboReadOnlyList = New ComboBox()
+        Me.lblLocationId = New Label()
+        Me.lblSystemID = New Label()
+        Me.lblSiteName = New Label()
+        Me.lblBusinessUnit = New Label()
+        Me.lblTimeZone = New Label()
+        Me.lblTimeZoneOffset = New Label()
+        Me.TabPageBUSettings = New TabPage()
+        Me.lblSystemID1 = New Label()
+        Me.lblCurrentSystemID = New Label()
+        Me.lblSiteName1 = New Label()
+        Me.lblCurrentSiteName = New Label()
+        Me.lblBusinessUnit1 = New Label()
+        Me.lblCurrentBusinessUnit = New Label()
+        Me.TabPageTimeZone = New TabPage()
+        Me.lblTimeZone1 = New Label()
+        Me.lblCurrentTimeZone = New Label()
+        Me.lblTimeZoneOffset1 = New Label()
+        Me.lblCurrentTimeZoneOffset = New Label()
         Me.SuspendLayout()
         '
         'TabControl1
         '
         Me.TabControl1.Dock = DockStyle.Fill
-        Me.TabControl1.TabPages.AddRange(New TabPage() {Me.TabPage1, Me.TabPage2, Me.TabPage3, Me.TabPage4, Me.TabPage5, Me.TabPage6, Me.TabPage7, Me.TabPage8, Me.TabPage9, Me.TabPage10, Me.TabPage11, Me.TabPage12, Me.TabPage13, Me.TabPage14, Me.TabPage15, Me.TabPage16, Me.TabPage17, Me.TabPage18, Me.TabPage19, Me.TabPage20, Me.TabPage21, Me.TabPage22, Me.TabPage23, Me.TabPage24, Me.TabPage25, Me.TabPage26})
+        Me.TabControl1.TabPages.AddRange(New TabPage() {Me.TabPage1, Me.TabPage2, Me.TabPage3, Me.TabPage4, Me.TabPage5, Me.TabPage6, Me.TabPage7, Me.TabPage8, Me.TabPage9, Me.TabPage10, Me.TabPage11, Me.TabPage12, Me.TabPage13, Me.TabPage14, Me.TabPage15, Me.TabPage16, Me.TabPage17, Me.TabPage18, Me.TabPage19, Me.TabPage20, Me.TabPage21, Me.TabPage22, Me.TabPage23, Me.TabPage24, Me.TabPage25, Me.TabPage26, Me.tpProject, Me.tpPortal, Me.tpSharePoint, Me.tpDevPortal, Me.tpDatabase, Me.tabCloud, Me.tabRTR, Me.tabP2P, Me.tabCustomActions, Me.tabDiffMerge, Me.tbPollingSourceProbe, Me.TabPageServices, Me.TabPageBUSettings, Me.TabPageTimeZone})
         '
         'Panel1: the button bar under TabControl1, one Panel per button
         '
@@ -422,77 +609,34 @@ Partial Class Main
         Me.CLOUD_MICROSOFT_AZURE_ACCOUNT.Dock = DockStyle.Fill
         Me.CLOUD_MICROSOFT_AZURE_ACCESS_KEY.Dock = DockStyle.Fill
         '
-        'TabPage8
+        'TabPage8 to TabPage13
         '
         Me.TabPage8.Text = "TabPage8"
-        Me.TabPage8.Controls.AddRange(New Control() {Me.Label19, Me.Label18, Me.TextBox1, Me.Label17})
-        Me.Label17.Dock = DockStyle.Top
+        Rows(Me.TabPage8, Me.Label17, Me.TextBox1, Me.Label18, Me.Label19)
         Me.Label17.Text = "Label17"
-        Me.TextBox1.Dock = DockStyle.Top
-        Me.Label18.Dock = DockStyle.Top
         Me.Label18.Text = "Label18"
-        Me.Label19.Dock = DockStyle.Top
         Me.Label19.Text = "Label19"
-        '
-        'TabPage9
-        '
         Me.TabPage9.Text = "TabPage9"
-        Me.TabPage9.Controls.AddRange(New Control() {Me.TextBox3, Me.Label20, Me.TextBox2})
-        Me.TextBox2.Dock = DockStyle.Top
-        Me.Label20.Dock = DockStyle.Top
+        Rows(Me.TabPage9, Me.TextBox2, Me.Label20, Me.TextBox3)
         Me.Label20.Text = "Label20"
-        Me.TextBox3.Dock = DockStyle.Top
-        '
-        'TabPage10
-        '
         Me.TabPage10.Text = "TabPage10"
-        Me.TabPage10.Controls.AddRange(New Control() {Me.TextBox6, Me.Label24, Me.Label23, Me.TextBox5, Me.TextBox4})
-        Me.TextBox4.Dock = DockStyle.Top
-        Me.TextBox5.Dock = DockStyle.Top
-        Me.Label23.Dock = DockStyle.Top
+        Rows(Me.TabPage10, Me.TextBox4, Me.TextBox5, Me.Label23, Me.Label24, Me.TextBox6)
         Me.Label23.Text = "Label23"
-        Me.Label24.Dock = DockStyle.Top
         Me.Label24.Text = "Label24"
-        Me.TextBox6.Dock = DockStyle.Top
-        '
-        'TabPage11
-        '
         Me.TabPage11.Text = "TabPage11"
-        Me.TabPage11.Controls.AddRange(New Control() {Me.TextBox9, Me.Label27, Me.Label26, Me.TextBox8, Me.TextBox7, Me.Label25})
-        Me.Label25.Dock = DockStyle.Top
+        Rows(Me.TabPage11, Me.Label25, Me.TextBox7, Me.TextBox8, Me.Label26, Me.Label27, Me.TextBox9)
         Me.Label25.Text = "Label25"
-        Me.TextBox7.Dock = DockStyle.Top
-        Me.TextBox8.Dock = DockStyle.Top
-        Me.Label26.Dock = DockStyle.Top
         Me.Label26.Text = "Label26"
-        Me.Label27.Dock = DockStyle.Top
         Me.Label27.Text = "Label27"
-        Me.TextBox9.Dock = DockStyle.Top
-        '
-        'TabPage12
-        '
         Me.TabPage12.Text = "TabPage12"
-        Me.TabPage12.Controls.AddRange(New Control() {Me.TextBox13, Me.Label31, Me.Label30, Me.TextBox12, Me.TextBox11, Me.Label29, Me.Label28, Me.TextBox10})
-        Me.TextBox10.Dock = DockStyle.Top
-        Me.Label28.Dock = DockStyle.Top
+        Rows(Me.TabPage12, Me.TextBox10, Me.Label28, Me.Label29, Me.TextBox11, Me.TextBox12, Me.Label30, Me.Label31, Me.TextBox13)
         Me.Label28.Text = "Label28"
-        Me.Label29.Dock = DockStyle.Top
         Me.Label29.Text = "Label29"
-        Me.TextBox11.Dock = DockStyle.Top
-        Me.TextBox12.Dock = DockStyle.Top
-        Me.Label30.Dock = DockStyle.Top
         Me.Label30.Text = "Label30"
-        Me.Label31.Dock = DockStyle.Top
         Me.Label31.Text = "Label31"
-        Me.TextBox13.Dock = DockStyle.Top
-        '
-        'TabPage13
-        '
         Me.TabPage13.Text = "TabPage13"
-        Me.TabPage13.Controls.AddRange(New Control() {Me.TextBox14, Me.Label32})
-        Me.Label32.Dock = DockStyle.Top
+        Rows(Me.TabPage13, Me.Label32, Me.TextBox14)
         Me.Label32.Text = "Label32"
-        Me.TextBox14.Dock = DockStyle.Top
         '
         'TabPage14
         '
@@ -553,10 +697,6 @@ Partial Class Main
         Me.Label74.Text = "Label74"
         Me.TextBox19.Dock = DockStyle.Fill
         Me.TextBox20.Dock = DockStyle.Fill
-        '
-        'TabPage18
-        '
-        Me.TabPage18.Text = "TabPage18"
         '
         'TabPage19
         '
@@ -704,7 +844,289 @@ Partial Class Main
         Me.Label93.Text = "Username and password"
         Me.STORAGE_DATABASE_USERNAME.Dock = DockStyle.Fill
         Me.STORAGE_DATABASE_PASSWORD.Dock = DockStyle.Fill
-
+        '
+        'tpProject to tpDatabase
+        '
+        Me.tpProject.Text = "Project"
+        Rows(Me.tpProject, Me.Label12, Me.tbProjectTitle, Me.Label22, Me.tbProjectName)
+        Me.Label12.Text = "Project title"
+        Me.Label22.Text = "Project name"
+        Me.tpPortal.Text = "Portal"
+        Rows(Me.tpPortal, Me.Label21, Me.tbPortalTenantName, Me.Label56, Me.tbPortalTitle, Me.Label57, Me.tbPortalSupportCert, Me.Label58, Me.tbPortalAdminCert)
+        Me.Label21.Text = "Tenant name"
+        Me.Label56.Text = "Portal title"
+        Me.Label57.Text = "Support certificate"
+        Me.Label58.Text = "Admin certificate"
+        Me.tpSharePoint.Text = "SharePoint"
+        Rows(Me.tpSharePoint, Me.Label73, Me.Label71, Me.tbAppPassword)
+        Me.Label73.Text = "SharePoint app"
+        Me.Label71.Text = "App password"
+        Me.tpDevPortal.Text = "Developer portal"
+        Rows(Me.tpDevPortal, Me.lblTitle, Me.Label91, Me.tbDevPortalAPIEndpoint)
+        Me.lblTitle.Text = "Developer portal"
+        Me.Label91.Text = "API endpoint"
+        Me.tpDatabase.Text = "Master database"
+        Rows(Me.tpDatabase, Me.Label92, Me.tbMasterDatabaseServer, Me.Label83, Me.tbMasterDatabaseCatalog, Me.Label5, Me.tbMasterDatabaseUser, Me.Label33, Me.tbMasterDatabasePassword)
+        Me.Label92.Text = "Server"
+        Me.Label83.Text = "Catalog"
+        Me.Label5.Text = "User"
+        Me.Label33.Text = "Password"
+        '
+        'TabPage18: the web server page, with tabSectionWebCustomer under its fields
+        '
+        Me.TabPage18.Text = "Web server"
+        Me.tabSectionWebCustomer.Dock = DockStyle.Fill
+        Me.TabPage18.Controls.Add(Me.tabSectionWebCustomer)
+        Rows(Me.TabPage18, Me.txtWebServerProduct, Me.cbWebServerSSLCertificate, Me.txtWebServerCORS, Me.txtWebServerSMTPPassword, Me.btnWebServerControllerBrowse, Me.Panel4, Me.Panel6)
+        Me.btnWebServerControllerBrowse.Text = "Browse for the controller..."
+        Me.Panel4.Height = 25
+        Me.Panel4.Controls.AddRange(New Control() {Me.txtWebServerHealthCheckDirectory, Me.Button2})
+        Me.txtWebServerHealthCheckDirectory.Dock = DockStyle.Fill
+        Me.Button2.Dock = DockStyle.Right
+        Me.Button2.Width = 200
+        Me.Button2.Text = "Health check directory..."
+        Me.Panel6.Height = 25
+        Me.Panel6.Controls.AddRange(New Control() {Me.txtWebServerCustomerWebSitesDirectory, Me.Button3})
+        Me.txtWebServerCustomerWebSitesDirectory.Dock = DockStyle.Fill
+        Me.Button3.Dock = DockStyle.Right
+        Me.Button3.Width = 200
+        Me.Button3.Text = "Customer web sites directory..."
+        Me.tabSectionWebCustomer.TabPages.AddRange(New TabPage() {Me.tabPagePayment, Me.tabPageLocalisation, Me.tabPageSales, Me.tabPageCommunication})
+        Me.tabPagePayment.Text = "Payment"
+        TwoColumns(Me.tabPagePayment, Me.tableLayoutPanelSecondaryControls)
+        TwoColumns(Me.tabPagePayment, Me.tableLayoutPanelPrimaryControls)
+        Me.tableLayoutPanelPrimaryControls.Dock = DockStyle.Top
+        Me.tableLayoutPanelPrimaryControls.AutoSize = True
+        Me.tableLayoutPanelPrimaryControls.Controls.AddRange(New Control() {Me.LabelPM, Me.LabelPO1, Me.TextBoxPaymentOptions})
+        Me.tableLayoutPanelPrimaryControls.SetColumnSpan(Me.LabelPM, 2)
+        Me.LabelPM.AutoSize = True
+        Me.LabelPM.Text = "Payment"
+        Me.LabelPO1.AutoSize = True
+        Me.LabelPO1.Text = "Payment options"
+        Me.TextBoxPaymentOptions.Dock = DockStyle.Fill
+        Me.tableLayoutPanelSecondaryControls.Controls.AddRange(New Control() {Me.LabelPM2, Me.TextBoxPaymentMessage})
+        Me.LabelPM2.AutoSize = True
+        Me.LabelPM2.Text = "Payment message"
+        Me.TextBoxPaymentMessage.Dock = DockStyle.Fill
+        Me.tabPageLocalisation.Text = "Localisation"
+        TwoColumns(Me.tabPageLocalisation, Me.tableLayoutPanelDetailView)
+        Me.tableLayoutPanelDetailView.Controls.AddRange(New Control() {Me.LabelID, Me.TextBoxID, Me.LabelCurrency, Me.TextBoxCurrency})
+        Me.LabelID.AutoSize = True
+        Me.LabelID.Text = "ID"
+        Me.TextBoxID.Dock = DockStyle.Fill
+        Me.LabelCurrency.AutoSize = True
+        Me.LabelCurrency.Text = "Currency"
+        Me.TextBoxCurrency.Dock = DockStyle.Fill
+        Me.tabPageSales.Text = "Sales"
+        TwoColumns(Me.tabPageSales, Me.tableLayoutPanelListView)
+        Me.tableLayoutPanelListView.Controls.AddRange(New Control() {Me.LabelSI1, Me.TextBoxDefaultSalesIDText, Me.LabelT, Me.TextBoxThanks, Me.LabelT2, Me.TextBoxTerms})
+        Me.LabelSI1.AutoSize = True
+        Me.LabelSI1.Text = "Default sales ID text"
+        Me.TextBoxDefaultSalesIDText.Dock = DockStyle.Fill
+        Me.LabelT.AutoSize = True
+        Me.LabelT.Text = "Thanks"
+        Me.TextBoxThanks.Dock = DockStyle.Fill
+        Me.LabelT2.AutoSize = True
+        Me.LabelT2.Text = "Terms"
+        Me.TextBoxTerms.Dock = DockStyle.Fill
+        Me.tabPageCommunication.Text = "Communication"
+        TwoColumns(Me.tabPageCommunication, Me.tableLayoutPanelEditEnhance)
+        TwoColumns(Me.tabPageCommunication, Me.tableLayoutPanelEditExtend)
+        Me.tableLayoutPanelEditExtend.Dock = DockStyle.Top
+        Me.tableLayoutPanelEditExtend.AutoSize = True
+        Me.tableLayoutPanelEditExtend.Controls.AddRange(New Control() {Me.LabelFrom_CUS, Me.TextBoxFrom_Customers, Me.TextBoxFrom_System})
+        Me.tableLayoutPanelEditExtend.SetRowSpan(Me.LabelFrom_CUS, 2)
+        Me.LabelFrom_CUS.AutoSize = True
+        Me.LabelFrom_CUS.Text = "From: customers and system"
+        Me.TextBoxFrom_Customers.Dock = DockStyle.Fill
+        Me.TextBoxFrom_System.Dock = DockStyle.Fill
+        Me.tableLayoutPanelEditEnhance.Controls.AddRange(New Control() {Me.LabelSA, Me.TextBoxServerAddress, Me.TextBoxSA2})
+        Me.tableLayoutPanelEditEnhance.SetRowSpan(Me.LabelSA, 2)
+        Me.LabelSA.AutoSize = True
+        Me.LabelSA.Text = "Server address"
+        Me.TextBoxServerAddress.Dock = DockStyle.Fill
+        Me.TextBoxSA2.Dock = DockStyle.Fill
+        '
+        'tabCloud, tabRTR and tabP2P
+        '
+        Me.tabCloud.Text = "Cloud"
+        TwoColumns(Me.tabCloud, Me.tlpCL)
+        Me.tlpCL.Controls.AddRange(New Control() {Me.lblCL, Me.lblAPI, Me.tbAPI, Me.lblKeyCL, Me.tbKeyCL, Me.lblSecret, Me.tbSecret, Me.lblVersion, Me.lblInfo, Me.lblNote})
+        Me.tlpCL.SetColumnSpan(Me.lblCL, 2)
+        Me.lblCL.AutoSize = True
+        Me.lblCL.Text = "Cloud"
+        Me.lblAPI.AutoSize = True
+        Me.lblAPI.Text = "API"
+        Me.tbAPI.Dock = DockStyle.Fill
+        Me.lblKeyCL.AutoSize = True
+        Me.lblKeyCL.Text = "Key"
+        Me.tbKeyCL.Dock = DockStyle.Fill
+        Me.lblSecret.AutoSize = True
+        Me.lblSecret.Text = "Secret"
+        Me.tbSecret.Dock = DockStyle.Fill
+        Me.tlpCL.SetColumnSpan(Me.lblVersion, 2)
+        Me.lblVersion.AutoSize = True
+        Me.lblVersion.Text = "Version"
+        Me.tlpCL.SetColumnSpan(Me.lblInfo, 2)
+        Me.lblInfo.AutoSize = True
+        Me.lblInfo.Text = "Info"
+        Me.tlpCL.SetColumnSpan(Me.lblNote, 2)
+        Me.lblNote.AutoSize = True
+        Me.lblNote.Text = "Note"
+        Me.tabRTR.Text = "RTR"
+        TwoColumns(Me.tabRTR, Me.tlpRTR)
+        Me.tlpRTR.Controls.AddRange(New Control() {Me.lblSecuRPC, Me.lblKeyRTR, Me.tbKeyRTR, Me.lblSecretRTR, Me.tbSecretRTR, Me.lblKeyBO, Me.lblMMI, Me.lblSecretMMI})
+        Me.tlpRTR.SetColumnSpan(Me.lblSecuRPC, 2)
+        Me.lblSecuRPC.AutoSize = True
+        Me.lblSecuRPC.Text = "SecuRPC"
+        Me.lblKeyRTR.AutoSize = True
+        Me.lblKeyRTR.Text = "RTR key"
+        Me.tbKeyRTR.Dock = DockStyle.Fill
+        Me.lblSecretRTR.AutoSize = True
+        Me.lblSecretRTR.Text = "RTR secret"
+        Me.tbSecretRTR.Dock = DockStyle.Fill
+        Me.tlpRTR.SetColumnSpan(Me.lblKeyBO, 2)
+        Me.lblKeyBO.AutoSize = True
+        Me.lblKeyBO.Text = "BO key"
+        Me.tlpRTR.SetColumnSpan(Me.lblMMI, 2)
+        Me.lblMMI.AutoSize = True
+        Me.lblMMI.Text = "MMI"
+        Me.tlpRTR.SetColumnSpan(Me.lblSecretMMI, 2)
+        Me.lblSecretMMI.AutoSize = True
+        Me.lblSecretMMI.Text = "MMI secret"
+        Me.tabP2P.Text = "P2P"
+        Rows(Me.tabP2P, Me.lblKeyP2P, Me.lblKeyV2, Me.tbKeyV2, Me.lblSecretV2, Me.lblPeers, Me.lblDuration, Me.lblBestView)
+        Me.lblKeyP2P.Text = "P2P key"
+        Me.lblKeyV2.Text = "Key (v2)"
+        Me.lblSecretV2.Text = "Secret (v2)"
+        Me.lblPeers.Text = "Peers"
+        Me.lblDuration.Text = "Duration"
+        Me.lblBestView.Text = "Best view"
+        '
+        'tabCustomActions and tabDiffMerge
+        '
+        Me.tabCustomActions.Text = "Custom actions"
+        TwoColumns(Me.tabCustomActions, Me.tlpCustomActions)
+        Me.tlpCustomActions.Controls.AddRange(New Control() {Me.Label41, Me.cboIgnoreKeysPolicy, Me.Label40, Me.cboSyncActionsDirection, Me.Label42, Me.txtdiffmergeprimary, Me.Label43, Me.txtdiffmergesecondary, Me.Label44, Me.txtdiffmergethirdfile, Me.Label46, Me.txtBaseFile, Me.btnOK, Me.btnCancel})
+        Me.Label41.AutoSize = True
+        Me.Label41.Text = "Ignore keys policy"
+        Me.cboIgnoreKeysPolicy.Dock = DockStyle.Fill
+        Me.Label40.AutoSize = True
+        Me.Label40.Text = "Sync actions direction"
+        Me.cboSyncActionsDirection.Dock = DockStyle.Fill
+        Me.Label42.AutoSize = True
+        Me.Label42.Text = "Primary file"
+        Me.txtdiffmergeprimary.Dock = DockStyle.Fill
+        Me.Label43.AutoSize = True
+        Me.Label43.Text = "Secondary file"
+        Me.txtdiffmergesecondary.Dock = DockStyle.Fill
+        Me.Label44.AutoSize = True
+        Me.Label44.Text = "Third file"
+        Me.txtdiffmergethirdfile.Dock = DockStyle.Fill
+        Me.Label46.AutoSize = True
+        Me.Label46.Text = "Base file"
+        Me.txtBaseFile.Dock = DockStyle.Fill
+        Me.btnOK.Text = "OK"
+        Me.btnCancel.Text = "Cancel"
+        Me.tabDiffMerge.Text = "Diff/merge"
+        TwoColumns(Me.tabDiffMerge, Me.tlpDiffMerge)
+        Me.tlpDiffMerge.Controls.AddRange(New Control() {Me.Label7, Me.txtDiffMergeTool, Me.Label6, Me.txtDiffMergeArguments, Me.Label9, Me.txtDiffMergeBaseFile, Me.Label45, Me.txtDiffMerge1stFile, Me.txtDiffMerge2ndFile, Me.txtDiffMerge3rdFile})
+        Me.Label7.AutoSize = True
+        Me.Label7.Text = "Tool"
+        Me.txtDiffMergeTool.Dock = DockStyle.Fill
+        Me.Label6.AutoSize = True
+        Me.Label6.Text = "Arguments"
+        Me.txtDiffMergeArguments.Dock = DockStyle.Fill
+        Me.Label9.AutoSize = True
+        Me.Label9.Text = "Base file"
+        Me.txtDiffMergeBaseFile.Dock = DockStyle.Fill
+        Me.tlpDiffMerge.SetRowSpan(Me.Label45, 3)
+        Me.Label45.AutoSize = True
+        Me.Label45.Text = "1st, 2nd and 3rd files"
+        Me.txtDiffMerge1stFile.Dock = DockStyle.Fill
+        Me.txtDiffMerge2ndFile.Dock = DockStyle.Fill
+        Me.txtDiffMerge3rdFile.Dock = DockStyle.Fill
+        '
+        'tbPollingSourceProbe
+        '
+        Me.tbPollingSourceProbe.Text = "Polling source probe"
+        TwoColumns(Me.tbPollingSourceProbe, Me.tlp29)
+        TwoColumns(Me.tbPollingSourceProbe, Me.tlp28)
+        Me.tlp28.Dock = DockStyle.Top
+        Me.tlp28.AutoSize = True
+        Me.tlp28.Controls.AddRange(New Control() {Me.lbl900, Me.cmbDiskCache, Me.lbl901, Me.txtDiskCacheDrive, Me.lbl902, Me.cmbDiskCacheSize, Me.chk901, Me.chk902, Me.chk903})
+        Me.lbl900.AutoSize = True
+        Me.lbl900.Text = "Disk cache"
+        Me.cmbDiskCache.Dock = DockStyle.Fill
+        Me.lbl901.AutoSize = True
+        Me.lbl901.Text = "Disk cache drive"
+        Me.txtDiskCacheDrive.Dock = DockStyle.Fill
+        Me.lbl902.AutoSize = True
+        Me.lbl902.Text = "Disk cache size"
+        Me.cmbDiskCacheSize.Dock = DockStyle.Fill
+        Me.chk901.Text = "chk901"
+        Me.chk902.Text = "chk902"
+        Me.chk903.Text = "chk903"
+        Me.tlp29.AutoScroll = True
+        Me.tlp29.Controls.AddRange(New Control() {Me.lbl903, Me.txtProbeName, Me.lbl904, Me.txtProbeLocation, Me.lbl905, Me.cmbPollingSourceProbeDestination, Me.chk1201, Me.chk1202, Me.chk1203, Me.chk1204, Me.chk1205, Me.chk502, Me.chk503, Me.chk701, Me.chk702, Me.chk703, Me.chk704, Me.chk705, Me.chk706})
+        Me.lbl903.AutoSize = True
+        Me.lbl903.Text = "Probe name"
+        Me.txtProbeName.Dock = DockStyle.Fill
+        Me.lbl904.AutoSize = True
+        Me.lbl904.Text = "Probe location"
+        Me.txtProbeLocation.Dock = DockStyle.Fill
+        Me.lbl905.AutoSize = True
+        Me.lbl905.Text = "Destination"
+        Me.cmbPollingSourceProbeDestination.Dock = DockStyle.Fill
+        Me.chk1201.Text = "chk1201"
+        Me.chk1202.Text = "chk1202"
+        Me.chk1203.Text = "chk1203"
+        Me.chk1204.Text = "chk1204"
+        Me.chk1205.Text = "chk1205"
+        Me.chk502.Text = "chk502"
+        Me.chk503.Text = "chk503"
+        Me.chk701.Text = "chk701"
+        Me.chk702.Text = "chk702"
+        Me.chk703.Text = "chk703"
+        Me.chk704.Text = "chk704"
+        Me.chk705.Text = "chk705"
+        Me.chk706.Text = "chk706"
+        '
+        'TabPageServices, TabPageBUSettings and TabPageTimeZone
+        '
+        Me.TabPageServices.Text = "Services"
+        TwoColumns(Me.TabPageServices, Me.TableLayoutPanel19)
+        Me.TableLayoutPanel19.Controls.AddRange(New Control() {Me.cboEnvVersion, Me.cboEnvBuild, Me.lblReadOnlyList, Me.cboReadOnlyList, Me.lblLocationId, Me.lblSystemID, Me.lblSiteName, Me.lblBusinessUnit, Me.lblTimeZone, Me.lblTimeZoneOffset})
+        Me.cboEnvBuild.Dock = DockStyle.Fill
+        Me.lblReadOnlyList.AutoSize = True
+        Me.lblReadOnlyList.Text = "Read-only list"
+        Me.cboReadOnlyList.Dock = DockStyle.Fill
+        Me.lblLocationId.AutoSize = True
+        Me.lblLocationId.Text = "Location ID"
+        Me.lblSystemID.AutoSize = True
+        Me.lblSystemID.Text = "System ID"
+        Me.lblSiteName.AutoSize = True
+        Me.lblSiteName.Text = "Site name"
+        Me.lblBusinessUnit.AutoSize = True
+        Me.lblBusinessUnit.Text = "Business unit"
+        Me.lblTimeZone.AutoSize = True
+        Me.lblTimeZone.Text = "Time zone"
+        Me.lblTimeZoneOffset.AutoSize = True
+        Me.lblTimeZoneOffset.Text = "Time zone offset"
+        Me.TabPageBUSettings.Text = "Business unit"
+        Rows(Me.TabPageBUSettings, Me.lblSystemID1, Me.lblCurrentSystemID, Me.lblSiteName1, Me.lblCurrentSiteName, Me.lblBusinessUnit1, Me.lblCurrentBusinessUnit)
+        Me.lblSystemID1.Text = "System ID"
+        Me.lblCurrentSystemID.Text = "Current system ID"
+        Me.lblSiteName1.Text = "Site name"
+        Me.lblCurrentSiteName.Text = "Current site name"
+        Me.lblBusinessUnit1.Text = "Business unit"
+        Me.lblCurrentBusinessUnit.Text = "Current business unit"
+        Me.TabPageTimeZone.Text = "Time zone"
+        Rows(Me.TabPageTimeZone, Me.lblTimeZone1, Me.lblCurrentTimeZone, Me.lblTimeZoneOffset1, Me.lblCurrentTimeZoneOffset)
+        Me.lblTimeZone1.Text = "Time zone"
+        Me.lblCurrentTimeZone.Text = "Current time zone"
+        Me.lblTimeZoneOffset1.Text = "Time zone offset"
+        Me.lblCurrentTimeZoneOffset.Text = "Current time zone offset"
         '
         'Main
         '
@@ -722,5 +1144,13 @@ Partial Class Main
         table.ColumnStyles.Add(New ColumnStyle())
         table.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100.0!))
         table.Dock = DockStyle.Fill
+    End Sub
+
+    'Stacks controls on a page in rows from the top, in the order given.
+    Private Shared Sub Rows(page As Control, ParamArray controls() As Control)
+        For i As Integer = controls.Length - 1 To 0 Step -1
+            controls(i).Dock = DockStyle.Top
+            page.Controls.Add(controls(i))
+        Next
     End Sub
 End Class

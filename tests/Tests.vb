@@ -37,6 +37,10 @@ Module Tests
             For i As Integer = 1 To 26
                 Check(Pages(form).TabPages(i - 1) Is Member(form, "TabPage" & i), "page " & i & " out of order")
             Next
+            PagesInOrder(form, Pages(form), 26, "tpProject tpPortal tpSharePoint tpDevPortal tpDatabase tabCloud tabRTR tabP2P tabCustomActions tabDiffMerge tbPollingSourceProbe TabPageServices TabPageBUSettings TabPageTimeZone")
+            Dim webCustomer As TabControl = CType(Member(form, "tabSectionWebCustomer"), TabControl)
+            Check(webCustomer.Parent Is Member(form, "TabPage18"), "tabSectionWebCustomer is not on TabPage18")
+            PagesInOrder(form, webCustomer, 0, "tabPagePayment tabPageLocalisation tabPageSales tabPageCommunication")
             Dim placed As Integer
             For Each prop As PropertyInfo In form.GetType().GetProperties(Members)
                 Dim control As Control = TryCast(If(prop.DeclaringType Is form.GetType(), prop.GetValue(form, Nothing), Nothing), Control)
@@ -44,8 +48,18 @@ Module Tests
                 Check(control.FindForm() Is form, prop.Name & " is not in the window")
                 placed += 1
             Next
-            Check(placed >= 225, placed & " controls placed")
+            Check(placed >= 412, placed & " controls placed")
         End Using
+    End Sub
+
+    ' Checks that tabs holds the named pages from index first on, in order, each with controls on it.
+    Sub PagesInOrder(form As Form, tabs As TabControl, first As Integer, names As String)
+        For Each name As String In names.Split(" "c)
+            Dim page As TabPage = CType(Member(form, name), TabPage)
+            Check(tabs.TabPages(first) Is page AndAlso page.Controls.Count > 0, name & " is not page " & first & " with controls")
+            first += 1
+        Next
+        Check(tabs.TabCount = first, tabs.TabCount & " pages")
     End Sub
 
     Sub NextThenBackMovesPageAndIndexes()
